@@ -190,7 +190,7 @@ Public Class Phonebook
         Dim contactid_index As Integer = 0
         For Each tempString In contactname_list
 
-            Dim arr = {CStr(contactid_list(contactid_index)), CStr(contactname_list(contactid_index)), CStr(contactno_list(contactid_index))}
+            Dim arr = {CStr(contactname_list(contactid_index)), CStr(contactno_list(contactid_index)), CStr(contactid_list(contactid_index))}
             DataGridView2.Rows.Add(arr)
             contactid_index = contactid_index + 1
 
