@@ -202,7 +202,7 @@ Public Class Demo
 
         If (recipient1_cmb.SelectedItem.ToString = "Phonebook" And groupid_phonebook = "" And contactname_phonebook = "") Then
             MsgBox("Please select recipient from phonebook")
-        Else
+        ElseIf recipient1_cmb.SelectedItem.ToString = "Phonebook" Then
             If groupid_phonebook <> "" Then
                 setResponse("http://www.pelnefen.com.my/api_send_sms_by_group.php?un=" + username + "&pwd=" + password + "&groupid=" + groupid_phonebook + "&msg=" + message1 + "&type=" + type1 + "&sendid=" + senderid1 + "")
             End If
@@ -306,7 +306,7 @@ Public Class Demo
 
         If (recipient2_cmb.SelectedItem.ToString = "Phonebook" And groupid_phonebook = "" And contactname_phonebook = "") Then
             MsgBox("Please select recipient from phonebook")
-        Else
+        ElseIf recipient2_cmb.SelectedItem.ToString = "Phonebook" Then
             If groupid_phonebook <> "" Then
                 setResponse("http://www.pelnefen.com.my/api_send_sms_by_group.php?un=" + username + "&pwd=" + password + "&groupid=" + groupid_phonebook + "&msg=" + message1 + "&type=" + type1 + "&sendid=" + senderid1 + "")
             End If

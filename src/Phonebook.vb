@@ -128,6 +128,7 @@ Public Class Phonebook
 
             groupid_index = groupid_index + 1
         Next
+        search_cmb.SelectedIndex = 0
 
         ' Clear the defaulted selected row
         DataGridView1.ClearSelection()

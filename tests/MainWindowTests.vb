@@ -77,7 +77,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub SendsAnSmsToAContactPickedFromThePhonebook()
+    Public Sub SendsAnSmsToAContactPickedFromThePhonebookAndThenOnlyToTheNumberTyped()
         Dim main = SignedIn()
         Compose(main, "Phonebook", "")
         Dim book = Forms.Phonebook
@@ -89,6 +89,10 @@ Public Class MainWindowTests
         main.send_btn.PerformClick()
         Assert.Contains("/api_send_sms_by_name.php?un=demo&pwd=secret&name=Siti", main.response_area.Text)
         Assert.Equal("OUTBOX|Demo|60122222222|1|Hello there", Outbox())
+        Compose(main, "Phone Number", "60127777777")
+        main.send_btn.PerformClick()
+        Assert.Equal("OUTBOX|Demo|60127777777|1|Hello there", Outbox())
+        Assert.Equal(98, Credit())
     End Sub
 
     <Fact>

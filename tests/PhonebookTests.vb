@@ -47,8 +47,8 @@ Public Class PhonebookTests
     End Sub
 
     <Fact>
-    Public Sub AddsRenamesAndRemovesAGroup()
-        Dim added, renamed, removed As New List(Of String)
+    Public Sub AddsRenamesAndRemovesAGroupAndThenSearchesAllContacts()
+        Dim added, renamed, removed, contacts As New List(Of String)
         InPhonebook(Sub(book)
                         NameGroup("Choir")
                         book.newgroup_btn.PerformClick()
@@ -60,10 +60,14 @@ Public Class PhonebookTests
                         Pick(book.DataGridView1, 0)
                         book.removegroup_btn.PerformClick()
                         removed = Rows(book.DataGridView1)
+                        book.TabControl1.SelectedIndex = 1
+                        book.search_btn.PerformClick()
+                        contacts = Rows(book.DataGridView2)
                     End Sub)
         Assert.Equal({"1|Family", "2|Office", "3|Friends", "6|Choir"}, added)
         Assert.Equal({"1|Family", "2|Office", "3|Friends", "6|Church"}, renamed)
         Assert.Equal({"2|Office", "3|Friends", "6|Church"}, removed)
+        Assert.Equal(5, contacts.Count)
     End Sub
 
     <Fact>
