@@ -69,7 +69,7 @@ Module Gateway
                 Return CStr(credit)
             Case "pelnefen_send.php"
                 If Not Has("dstno", "msg", "type", "sendid") Then Return Missing
-                Return Send(Value("sendid"), Value("type"), Value("msg"), {Value("dstno")})
+                Return Send(Value("sendid"), Value("type"), Value("msg"), Value("dstno").Split({";"c}, StringSplitOptions.RemoveEmptyEntries))
             Case "api_send_sms_by_name.php"
                 If Not Has("name", "msg", "type", "sendid") Then Return Missing
                 Return Send(Value("sendid"), Value("type"), Value("msg"),
