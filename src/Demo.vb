@@ -34,7 +34,11 @@ Public Class Demo
         schedulename_list.Clear()
         scheduledesc_list.Clear()
         DataGridView1.Rows.Clear()
-        result = webClient.DownloadString(url)
+        Try
+            result = webClient.DownloadString(url)
+        Catch ex As WebException
+            result = ex.Message
+        End Try
         response_area.AppendText("----- Command Breaker -----" + vbLf)
         response_area.AppendText(url + vbLf)
         response_area.AppendText(result + vbLf)
@@ -136,7 +140,12 @@ Public Class Demo
     Private Sub set_btn_Click(sender As Object, e As EventArgs) Handles set_btn.Click
         username = Uri.EscapeDataString(username_txt.Text.Trim)
         password = Uri.EscapeDataString(password_txt.Text.Trim)
-        result = webClient.DownloadString("http://www.pelnefen.com.my/pelnefen_balance.php?un=" + username + "&pwd=" + password + "")
+        Try
+            result = webClient.DownloadString("http://www.pelnefen.com.my/pelnefen_balance.php?un=" + username + "&pwd=" + password + "")
+        Catch ex As WebException
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         If result = "-1008 = MISSING PARAMETER" Then
             MsgBox("Invalid pelneFen credential inserted.")
@@ -193,11 +202,13 @@ Public Class Demo
         message1 = Uri.EscapeDataString(message1_area.Text.Trim)
         If message1 = "" Then
             MsgBox("Please insert message")
+            Exit Sub
         End If
 
         senderid1 = Uri.EscapeDataString(senderid1_txt.Text.Trim)
         If senderid1 = "" Then
             MsgBox("Please insert sender ID")
+            Exit Sub
         End If
 
         If (recipient1_cmb.SelectedItem.ToString = "Phonebook" And groupid_phonebook = "" And contactname_phonebook = "") Then
@@ -237,7 +248,11 @@ Public Class Demo
     End Sub
 
     Private Sub setResponse(url As String)
-        result = webClient.DownloadString(url)
+        Try
+            result = webClient.DownloadString(url)
+        Catch ex As WebException
+            result = ex.Message
+        End Try
         response_area.AppendText("----- Command Breaker -----" + vbLf)
         response_area.AppendText(url + vbLf)
         response_area.AppendText(result + vbLf)
@@ -297,11 +312,13 @@ Public Class Demo
         message1 = Uri.EscapeDataString(message1)
         If message1 = "" Then
             MsgBox("Please insert message")
+            Exit Sub
         End If
 
         senderid1 = Uri.EscapeDataString(senderid2_txt.Text.Trim)
         If senderid1 = "" Then
             MsgBox("Please insert sender ID")
+            Exit Sub
         End If
 
         If (recipient2_cmb.SelectedItem.ToString = "Phonebook" And groupid_phonebook = "" And contactname_phonebook = "") Then
@@ -339,7 +356,11 @@ Public Class Demo
         If schedular_id = "" Then
             MsgBox("Please select a schedule from the table")
         Else
-            result = webClient.DownloadString("http://www.pelnefen.com.my/pelnefen_scheduler.php?un=" + username + "&pwd=" + password + "&scid=" + schedular_id + "&action=delete")
+            Try
+                result = webClient.DownloadString("http://www.pelnefen.com.my/pelnefen_scheduler.php?un=" + username + "&pwd=" + password + "&scid=" + schedular_id + "&action=delete")
+            Catch ex As WebException
+                result = ex.Message
+            End Try
             response_area.AppendText("----- Command Breaker -----" + vbLf)
             response_area.AppendText("http://www.pelnefen.com.my/pelnefen_scheduler.php?un=" + username + "&pwd=" + password + "&scid=" + schedular_id + "&action=delete" + vbLf)
             response_area.AppendText(result + vbLf)

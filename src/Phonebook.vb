@@ -77,7 +77,11 @@ Public Class Phonebook
         DataGridView1.Rows.Clear()
 
         ' WebClient process
-        result = webClient.DownloadString(url)
+        Try
+            result = webClient.DownloadString(url)
+        Catch ex As System.Net.WebException
+            result = ex.Message
+        End Try
 
         ' Write on server response monitor
         response_area.AppendText("----- Command Breaker -----" & Chr(10))
@@ -144,7 +148,11 @@ Public Class Phonebook
         DataGridView2.Rows.Clear()
 
         ' WebClient process
-        result = webClient.DownloadString(url)
+        Try
+            result = webClient.DownloadString(url)
+        Catch ex As System.Net.WebException
+            result = ex.Message
+        End Try
 
         ' Write on server response monitor
         response_area.AppendText("----- Command Breaker -----" & Chr(10))
@@ -224,7 +232,11 @@ Public Class Phonebook
     Private Sub removegroup_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removegroup_btn.Click
         If selected_groupid <> "" Then
 
-            result = webClient.DownloadString("http://www.smsgateway.example/api_delete_contact_group.php?un=" & username & "&pwd=" & password & "&groupid=" & selected_groupid.ToString & "")
+            Try
+                result = webClient.DownloadString("http://www.smsgateway.example/api_delete_contact_group.php?un=" & username & "&pwd=" & password & "&groupid=" & selected_groupid.ToString & "")
+            Catch ex As System.Net.WebException
+                result = ex.Message
+            End Try
 
             response_area.AppendText("----- Command Breaker -----" & Chr(10))
             response_area.AppendText("http://www.smsgateway.example/api_delete_contact_group.php?un=" & username & "&pwd=" & password & "&groupid=" & selected_groupid.ToString & "" & Chr(10))
@@ -243,9 +255,13 @@ Public Class Phonebook
         If selected_groupid = "" Then
             MsgBox("Please select a group from the table.")
         Else
-            GroupEditor.ShowDialog()
+            If GroupEditor.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-            result = webClient.DownloadString("http://www.smsgateway.example/api_edit_contact_group.php?un=" & username & "&pwd=" & password & "&name=" & groupname + "&groupid=" & selected_groupid + "")
+            Try
+                result = webClient.DownloadString("http://www.smsgateway.example/api_edit_contact_group.php?un=" & username & "&pwd=" & password & "&name=" & groupname + "&groupid=" & selected_groupid + "")
+            Catch ex As System.Net.WebException
+                result = ex.Message
+            End Try
 
             response_area.AppendText("----- Command Breaker -----" & Chr(10))
             response_area.AppendText("http://www.smsgateway.example/api_edit_contact_group.php?un=" & username & "&pwd=" & password & "&name=" & groupname + "&groupid=" & selected_groupid + "" & Chr(10))
@@ -257,9 +273,13 @@ Public Class Phonebook
     End Sub
 
     Private Sub newgroup_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles newgroup_btn.Click
-        GroupEditor.ShowDialog()
+        If GroupEditor.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-        result = webClient.DownloadString("http://www.smsgateway.example/api_add_contact_group.php?un=" & username & "&pwd=" & password & "&name=" & groupname & "")
+        Try
+            result = webClient.DownloadString("http://www.smsgateway.example/api_add_contact_group.php?un=" & username & "&pwd=" & password & "&name=" & groupname & "")
+        Catch ex As System.Net.WebException
+            result = ex.Message
+        End Try
 
         response_area.AppendText("----- Command Breaker -----" & Chr(10))
         response_area.AppendText("http://www.smsgateway.example/api_add_contact_group.php?un=" & username & "&pwd=" & password & "&name=" & groupname & "" & Chr(10))

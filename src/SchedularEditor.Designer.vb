@@ -263,10 +263,10 @@ Partial Class SchedularEditor
         'hour1_cmb
         '
         Me.hour1_cmb.AllowDrop = True
-        Me.hour1_cmb.AutoCompleteCustomSource.AddRange(New String() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24"})
+        Me.hour1_cmb.AutoCompleteCustomSource.AddRange(New String() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23"})
         Me.hour1_cmb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.hour1_cmb.FormattingEnabled = True
-        Me.hour1_cmb.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24"})
+        Me.hour1_cmb.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23"})
         Me.hour1_cmb.Location = New System.Drawing.Point(154, 368)
         Me.hour1_cmb.Name = "hour1_cmb"
         Me.hour1_cmb.Size = New System.Drawing.Size(226, 21)

@@ -35,26 +35,30 @@ Public Class SchedularEditor
     End Sub
 
     Private Sub send_btn_Click(sender As System.Object, e As System.EventArgs) Handles send_btn.Click
-        recipient1 = (phoneno1_txt.Text).Trim().Replace(" ", "%20")
+        recipient1 = Uri.EscapeDataString((phoneno1_txt.Text).Trim())
         If recipient1 = "" Then
             MsgBox("Please insert phone number")
+            Exit Sub
         End If
         If (messagetype1_cmb.SelectedItem.ToString()) = "1 - ASCII (English, Bahasa Melayu, etc)" Then
             type1 = "1"
         Else
             type1 = "2"
         End If
-        message1 = (message1_area.Text).Trim().Replace(" ", "%20")
+        message1 = Uri.EscapeDataString((message1_area.Text).Trim())
         If message1 = "" Then
             MsgBox("Please insert message")
+            Exit Sub
         End If
-        senderid1 = (senderid1_txt.Text).Trim().Replace(" ", "%20")
+        senderid1 = Uri.EscapeDataString((senderid1_txt.Text).Trim())
         If senderid1 = "" Then
             MsgBox("Please insert sender ID")
+            Exit Sub
         End If
-        taskdescription1 = (taskdescription1_txt.Text).Trim().Replace(" ", "%20")
+        taskdescription1 = Uri.EscapeDataString((taskdescription1_txt.Text).Trim())
         If taskdescription1 = "" Then
             MsgBox("Please task description")
+            Exit Sub
         End If
         senddate = DateTimePicker.Value.ToString("yyyy-MM-dd")
         If action = "add" Then
@@ -64,7 +68,11 @@ Public Class SchedularEditor
         End If
     End Sub
     Private Sub setResponse(url As String)
-        result = webClient.DownloadString(url)
+        Try
+            result = webClient.DownloadString(url)
+        Catch ex As WebException
+            result = ex.Message
+        End Try
         response_area.AppendText("----- Command Breaker -----" + Chr(10))
         response_area.AppendText(url + Chr(10))
         response_area.AppendText(result + Chr(10))

@@ -56,6 +56,12 @@ Public MustInherit Class FormsTest
                    "&type=1&sendid=Demo&date=2026-12-20&hour=09&min=00&week=1&month=1&day=1")
     End Function
 
+    ' Points the program's web calls at a port on this machine where nothing listens, and returns the error that a call meets.
+    Protected Shared Function LoseTheGateway() As String
+        WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", 1)
+        Return Assert.Throws(Of WebException)(Function() Ask("pelnefen_balance.php")).Message
+    End Function
+
     ' The next message in the stand-in's outbox.
     Protected Function Outbox() As String
         Dim line = gateway.StandardOutput.ReadLineAsync()

@@ -96,17 +96,43 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub SendAsksForWhatIsMissing()
+    Public Sub SendAsksForWhatIsMissingAndSendsNothingWithoutIt()
         Dim main = SignedIn()
-        Compose(main, "Phone Number", "")
+        Compose(main, "Phone Number", "60127777777")
         main.message1_area.Text = ""
+        main.send_btn.PerformClick()
+        Compose(main, "Phone Number", "60127777777")
         main.senderid1_txt.Text = ""
+        main.send_btn.PerformClick()
+        Compose(main, "Phone Number", "")
         main.send_btn.PerformClick()
         Compose(main, "Phonebook", "")
         main.send_btn.PerformClick()
+        main.TabControl1.SelectedIndex = 4
+        main.recipient2_cmb.SelectedItem = "Phone Number"
+        main.phoneno2_txt.Text = "60127777777"
+        main.message2_area.Text = ""
+        main.send2_btn.PerformClick()
         Assert.Equal({"Please insert message", "Please insert sender ID", "Please insert recipient phone number",
-                      "Please select recipient from phonebook"}, Messages)
+                      "Please select recipient from phonebook", "Please insert message"}, Messages)
+        Assert.DoesNotContain("pelnefen_send.php", main.response_area.Text)
         Assert.Equal(100, Credit())
+    End Sub
+
+    <Fact>
+    Public Sub SaysSoWhenTheGatewayCantBeReached()
+        Dim main = SignedIn()
+        Dim failure = LoseTheGateway()
+        main.TabControl1.SelectedIndex = 3
+        main.checkbalance_btn.PerformClick()
+        Assert.Contains("/pelnefen_balance.php?un=demo&pwd=secret" & vbLf & failure & vbLf, main.response_area.Text)
+        main.TabControl1.SelectedIndex = 0
+        main.reset_btn.PerformClick()
+        main.username_txt.Text = "demo"
+        main.password_txt.Text = "secret"
+        main.set_btn.PerformClick()
+        Assert.Equal({failure}, Messages)
+        Assert.Equal({True, False, False, False, False}, Tabs(main))
     End Sub
 
     <Fact>

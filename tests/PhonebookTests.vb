@@ -46,13 +46,23 @@ Public Class PhonebookTests
         Assert.Equal({"Ali|60123333333|3", "Kumar|60124444444|4"}, office)
     End Sub
 
+    Private Sub CancelGroup()
+        WhenShown(Forms.GroupEditor, Sub() Forms.GroupEditor.Cancel_Button.PerformClick())
+    End Sub
+
     <Fact>
     Public Sub AddsRenamesAndRemovesAGroupAndThenSearchesAllContacts()
-        Dim added, renamed, removed, contacts As New List(Of String)
+        Dim added, cancelled, renamed, removed, contacts As New List(Of String)
         InPhonebook(Sub(book)
-                        NameGroup("Choir")
+                        NameGroup("Choir & Band")
                         book.newgroup_btn.PerformClick()
                         added = Rows(book.DataGridView1)
+                        CancelGroup()
+                        book.newgroup_btn.PerformClick()
+                        Pick(book.DataGridView1, 0)
+                        CancelGroup()
+                        book.updategroup_btn.PerformClick()
+                        cancelled = Rows(book.DataGridView1)
                         Pick(book.DataGridView1, 3)
                         NameGroup("Church")
                         book.updategroup_btn.PerformClick()
@@ -64,7 +74,8 @@ Public Class PhonebookTests
                         book.search_btn.PerformClick()
                         contacts = Rows(book.DataGridView2)
                     End Sub)
-        Assert.Equal({"1|Family", "2|Office", "3|Friends", "6|Choir"}, added)
+        Assert.Equal({"1|Family", "2|Office", "3|Friends", "6|Choir & Band"}, added)
+        Assert.Equal(added, cancelled)
         Assert.Equal({"1|Family", "2|Office", "3|Friends", "6|Church"}, renamed)
         Assert.Equal({"2|Office", "3|Friends", "6|Church"}, removed)
         Assert.Equal(5, contacts.Count)
@@ -82,5 +93,18 @@ Public Class PhonebookTests
                     End Sub)
         Assert.Equal({"Please select a group from the table.", "Please select a group from the table."}, Messages)
         Assert.Contains("/api_add_contact_group.php?un=demo&pwd=secret&name=" & vbLf & "-1008 = MISSING PARAMETER", monitor)
+    End Sub
+
+    <Fact>
+    Public Sub SaysSoWhenTheGatewayCantBeReached()
+        Dim monitor = "", failure = ""
+        InPhonebook(Sub(book)
+                        failure = LoseTheGateway()
+                        NameGroup("Choir")
+                        book.newgroup_btn.PerformClick()
+                        monitor = book.response_area.Text
+                    End Sub)
+        Assert.Contains("&name=Choir" & vbLf & failure & vbLf, monitor)
+        Assert.EndsWith("/api_list_of_contact_group.php?un=demo&pwd=secret" & vbLf & failure & vbLf, monitor)
     End Sub
 End Class

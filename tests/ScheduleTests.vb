@@ -33,7 +33,7 @@ Public Class ScheduleTests
         Dim main = OnScheduleTab()
         Dim editor = Forms.SchedularEditor
         Dim counted = "", monitor = ""
-        Edit("60128888888", "Monday meeting", Sub()
+        Edit("60128888888", "Mon & Tue meeting", Sub()
                                                   Raise(editor.message1_area, "OnKeyUp", New KeyEventArgs(Keys.G))
                                                   counted = editor.countwords1_lbl.Text
                                                   monitor = editor.response_area.Text
@@ -41,7 +41,7 @@ Public Class ScheduleTests
         main.add_btn.PerformClick()
         Assert.Equal("12", counted)
         Assert.Contains("/pelnefen_scheduler.php?un=demo&pwd=secret&dstno=60128888888", monitor)
-        Assert.Equal({"6|60128888888|Monday meeting"}, Rows(main.DataGridView1))
+        Assert.Equal({"6|60128888888|Mon & Tue meeting"}, Rows(main.DataGridView1))
     End Sub
 
     <Fact>
@@ -64,12 +64,27 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
-    Public Sub UpdateAndRemoveNeedAPickedSchedule()
+    Public Sub ScheduleChangesAskForWhatIsMissing()
         AddSchedule()
         Dim main = OnScheduleTab()
         main.update_btn.PerformClick()
         main.remove_btn.PerformClick()
-        Assert.Equal({"Please select a schedule from the table", "Please select a schedule from the table"}, Messages)
+        Dim monitor = ""
+        Edit("60128888888", "", Sub() monitor = Forms.SchedularEditor.response_area.Text)
+        main.add_btn.PerformClick()
+        Assert.Equal({"Please select a schedule from the table", "Please select a schedule from the table", "Please task description"}, Messages)
+        Assert.DoesNotContain("pelnefen_scheduler.php", monitor)
         Assert.Single(Rows(main.DataGridView1))
+    End Sub
+
+    <Fact>
+    Public Sub SaysSoWhenTheGatewayCantBeReached()
+        Dim main = OnScheduleTab()
+        Dim failure = LoseTheGateway()
+        Dim monitor = ""
+        Edit("60128888888", "Monday meeting", Sub() monitor = Forms.SchedularEditor.response_area.Text)
+        main.add_btn.PerformClick()
+        Assert.Contains("&day=1" & vbLf & failure & vbLf, monitor)
+        Assert.Contains("/api_list_of_schedule.php?un=demo&pwd=secret" & vbLf & failure & vbLf, main.response_area.Text)
     End Sub
 End Class
