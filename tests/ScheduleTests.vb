@@ -34,10 +34,10 @@ Public Class ScheduleTests
         Dim editor = Forms.SchedularEditor
         Dim counted = "", monitor = ""
         Edit("60128888888", "Mon & Tue meeting", Sub()
-                                                  Raise(editor.message1_area, "OnKeyUp", New KeyEventArgs(Keys.G))
-                                                  counted = editor.countwords1_lbl.Text
-                                                  monitor = editor.response_area.Text
-                                              End Sub)
+                                                     Raise(editor.message1_area, "OnKeyUp", New KeyEventArgs(Keys.G))
+                                                     counted = editor.countwords1_lbl.Text
+                                                     monitor = editor.response_area.Text
+                                                 End Sub)
         main.add_btn.PerformClick()
         Assert.Equal("12", counted)
         Assert.Contains("/pelnefen_scheduler.php?un=demo&pwd=secret&dstno=60128888888", monitor)
