@@ -118,8 +118,7 @@ Public Class Demo
             data(0) = scheduleid_list.Item(z)
             data(1) = schedulename_list.Item(z)
             data(2) = scheduledesc_list.Item(z)
-            Dim row0 As String() = data
-            DataGridView1.Rows.Add(row0)
+            DataGridView1.Rows.Add(data)
             z = z + 1
         Next
 
@@ -371,8 +370,7 @@ Public Class Demo
     End Sub
 
     Private Sub DataGridView1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
-        Dim cell0 = DataGridView1.Rows(e.RowIndex).Cells(0).Value
-        schedular_id = cell0.ToString
+        schedular_id = DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString
     End Sub
 
     Private Sub add_btn_Click(sender As Object, e As EventArgs) Handles add_btn.Click

@@ -220,13 +220,11 @@ Public Class Phonebook
 
     Private Sub DataGridView2_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
         If e.RowIndex < 0 Then Exit Sub
-        selected_contactname = DataGridView2.Rows(e.RowIndex).Cells(0).Value
-        selected_contactname = selected_contactname.ToString
+        selected_contactname = DataGridView2.Rows(e.RowIndex).Cells(0).Value.ToString
     End Sub
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         If e.RowIndex < 0 Then Exit Sub
-        selected_groupid = DataGridView1.Rows(e.RowIndex).Cells(0).Value
-        selected_groupid = selected_groupid.ToString
+        selected_groupid = DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString
     End Sub
 
     Private Sub removegroup_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles removegroup_btn.Click
