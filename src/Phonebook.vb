@@ -29,8 +29,8 @@ Public Class Phonebook
 
     Private Sub Phonebook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        username = username.ToString.Replace(" ", "%20")
-        password = password.ToString.Replace(" ", "%20")
+        username = username.Replace(" ", "%20")
+        password = password.Replace(" ", "%20")
 
         ' Adding title to contact groups table
         DataGridView1.ColumnCount = 2

@@ -1,5 +1,4 @@
 Imports System.Net
-Imports System.Text
 
 Public Class SchedularEditor
     Public username As String
@@ -18,8 +17,8 @@ Public Class SchedularEditor
 
 
     Private Sub SchedularEditor_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        username = username.ToString.Replace(" ", "%20")
-        password = password.ToString.Replace(" ", "%20")
+        username = username.Replace(" ", "%20")
+        password = password.Replace(" ", "%20")
         messagetype1_cmb.SelectedIndex = 0
         trigger1_cmb.SelectedIndex = 0
         hour1_cmb.SelectedIndex = 0
@@ -35,27 +34,27 @@ Public Class SchedularEditor
     End Sub
 
     Private Sub send_btn_Click(sender As System.Object, e As System.EventArgs) Handles send_btn.Click
-        recipient1 = Uri.EscapeDataString((phoneno1_txt.Text).Trim())
+        recipient1 = Uri.EscapeDataString(phoneno1_txt.Text.Trim())
         If recipient1 = "" Then
             MsgBox("Please insert phone number")
             Exit Sub
         End If
-        If (messagetype1_cmb.SelectedItem.ToString()) = "1 - ASCII (English, Bahasa Melayu, etc)" Then
+        If messagetype1_cmb.SelectedItem.ToString() = "1 - ASCII (English, Bahasa Melayu, etc)" Then
             type1 = "1"
         Else
             type1 = "2"
         End If
-        message1 = Uri.EscapeDataString((message1_area.Text).Trim())
+        message1 = Uri.EscapeDataString(message1_area.Text.Trim())
         If message1 = "" Then
             MsgBox("Please insert message")
             Exit Sub
         End If
-        senderid1 = Uri.EscapeDataString((senderid1_txt.Text).Trim())
+        senderid1 = Uri.EscapeDataString(senderid1_txt.Text.Trim())
         If senderid1 = "" Then
             MsgBox("Please insert sender ID")
             Exit Sub
         End If
-        taskdescription1 = Uri.EscapeDataString((taskdescription1_txt.Text).Trim())
+        taskdescription1 = Uri.EscapeDataString(taskdescription1_txt.Text.Trim())
         If taskdescription1 = "" Then
             MsgBox("Please task description")
             Exit Sub
