@@ -128,9 +128,7 @@ Public Class MainWindowTests
         Assert.Contains("/pelnefen_balance.php?un=demo&pwd=secret" & vbLf & failure & vbLf, main.response_area.Text)
         main.TabControl1.SelectedIndex = 0
         main.reset_btn.PerformClick()
-        main.username_txt.Text = "demo"
-        main.password_txt.Text = "secret"
-        main.set_btn.PerformClick()
+        SignedIn()
         Assert.Equal({failure}, Messages)
         Assert.Equal({True, False, False, False, False}, Tabs(main))
     End Sub
